@@ -5,14 +5,13 @@
 ' field's state.
 Public Class frm_CoffeeWare
     Private Sub frm_CoffeeWare_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        cls_Language.prc_Set_Language()                                         '2020/01/28 追加
         ' 　寄付金額 選択されていないとき、振り込み先表示をクリックできない
         btn_Display_Bank.Enabled = False
         ' Setting the index from -1 to 0 raises SelectedIndexChanged, which re-enables the button
         ' disabled just above, so the dialog opens with the first amount selected and the button
         ' usable.
         lbx_Donate_List.SelectedIndex = 0
-
-        cls_Language.prc_Set_Language()                                         '2020/01/28 追加
 
         'frm_CoffeeWareが開かれたら、frm_MagnifierをFALSEにする
         frm_Magnifier.TopMost = False
@@ -55,6 +54,8 @@ Public Class frm_CoffeeWare
                     WebURL = "http://bravelor.com/software/CoffeeWare/10_PayPal_Donation.html"
                 Case 2
                     WebURL = "http://bravelor.com/software/CoffeeWare/15_PayPal_Donation.html"
+                Case 3
+                    WebURL = "http://bravelor.com/software/CoffeeWare/20_PayPal_Donation.html"
             End Select
             ' In .NET Framework, Process.Start with a web address opens it through the shell's
             ' default handler, normally the browser.
