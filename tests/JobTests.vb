@@ -142,7 +142,7 @@ Public Class JobTests
 
     <TestCase("en-US", "about CoffeeWare", "    Donate")>
     <TestCase("ja-JP", "CoffeeWare のご案内", "　　　振込先 表示   ")>
-    Sub DonationDialog_IsWordedByCultureAndHandsTopMostBack(culture As String, title As String, button As String)
+    Sub DonationDialog_IsWordedByCultureWithTheFirstAmountChosen(culture As String, title As String, button As String)
         Dim coffee = OpenCoffeeWare(culture)
         Assert.That(coffee.Visible, [Is].True)
         Assert.That(coffee.Text, [Is].EqualTo(title))
@@ -150,12 +150,17 @@ Public Class JobTests
         Assert.That(coffee.lbx_Donate_List.Items.Count, [Is].EqualTo(4))
         Assert.That(coffee.lbx_Donate_List.SelectedIndex, [Is].EqualTo(0))
         Assert.That(coffee.btn_Display_Bank.Enabled, [Is].True)
+    End Sub
+
+    <Test>
+    Sub DonationDialog_TakesTopMostAndHandsItBackOnlyWhenSet()
+        Dim coffee = OpenCoffeeWare("en-US")
         Assert.That(Magnifier.TopMost, [Is].False)
         coffee.Close()
         Assert.That(Magnifier.TopMost, [Is].True)
 
         Magnifier.chk_TopMost.Checked = False
-        OpenCoffeeWare(culture).Close()
+        OpenCoffeeWare("en-US").Close()
         Assert.That(Magnifier.TopMost, [Is].False)
     End Sub
 
