@@ -70,6 +70,6 @@ Public Class frm_CoffeeWare
     End Sub
     'ラベルの色
     Private Sub btn_Display_Bank_MouseLeave(sender As Object, e As EventArgs) Handles btn_Display_Bank.MouseLeave
-        btn_Display_Bank.BackColor = Color.Transparent
+        btn_Display_Bank.BackColor = Color.Aquamarine
     End Sub
 End Class
