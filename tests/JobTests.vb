@@ -150,6 +150,9 @@ Public Class JobTests
         Assert.That(coffee.lbx_Donate_List.Items.Count, [Is].EqualTo(4))
         Assert.That(coffee.lbx_Donate_List.SelectedIndex, [Is].EqualTo(0))
         Assert.That(coffee.btn_Display_Bank.Enabled, [Is].True)
+        Raise(coffee.btn_Display_Bank, "OnMouseEnter", EventArgs.Empty)
+        Raise(coffee.btn_Display_Bank, "OnMouseLeave", EventArgs.Empty)
+        Assert.That(coffee.btn_Display_Bank.BackColor, [Is].EqualTo(Color.Aquamarine))
     End Sub
 
     <Test>
