@@ -112,12 +112,10 @@ Public Class frm_Magnifier
         End Using
 
 
-        Using b2 As New Bitmap(100, 100)                                '2024/07/02
-            Using hand As Bitmap = My.Resources.move_hand
-                ' The hand image is drawn at a fixed client position as a drag hint. Dragging
-                ' itself works anywhere on the form surface not covered by a control.
-                e.Graphics.DrawImage(hand, MoveHand_Pos.X, MoveHand_Pos.Y, MoveHand_Size.Width, MoveHand_Size.Height)
-            End Using
+        Using hand As Bitmap = My.Resources.move_hand                   '2024/07/02
+            ' The hand image is drawn at a fixed client position as a drag hint. Dragging
+            ' itself works anywhere on the form surface not covered by a control.
+            e.Graphics.DrawImage(hand, MoveHand_Pos.X, MoveHand_Pos.Y, MoveHand_Size.Width, MoveHand_Size.Height)
         End Using
 
     End Sub
