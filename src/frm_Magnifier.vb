@@ -35,7 +35,7 @@ Public Class frm_Magnifier
     Private Sub prc_DispVersion()                                               '2020/02/05 追加(ここから)
         Dim fvInfo As FileVersionInfo =
             FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
-        Dim version As String = fvInfo.ProductVersion.ToString
+        Dim version As String = fvInfo.ProductVersion
         Me.Text = "NorveTec  (ver. " + version + ")"
     End Sub                                                                     '2020/02/05 追加(ここまで)
 
