@@ -43,7 +43,7 @@ Public Class cls_Language
     Public Sub prc_Set_Language()
         ' Lower-casing makes the test case-insensitive: "ja-JP" becomes "ja-jp" and matches, while
         ' any other name, such as "en-us" or "zh-tw", falls through to English.
-        Dim prv_Culture As String = Globalization.CultureInfo.CurrentCulture.Name.ToString.ToLower
+        Dim prv_Culture As String = Globalization.CultureInfo.CurrentCulture.Name.ToLower
         If prv_Culture = "ja-jp" Then
             ' Disp_Language is set before the display call, so it already holds the choice while
             ' the form texts are being written.
@@ -139,7 +139,7 @@ Public Class cls_Language
             .lbl_Select.Text = "Choose:"
             '
             .lbl_Description.Text =
-                 vbcrlf &
+                 vbCrLf &
                  "　　This software is a 'freeware'," & vbCrLf &
                  "    developed by T.Yamada (Example Studio:Japan)." & vbCrLf &
                  vbCrLf &
